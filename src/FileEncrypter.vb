@@ -50,10 +50,10 @@ Public Class FileEncrypter
             If FolderBrowserDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
                 Dim m As String = txtDestination.Text
                 txtDestination.Text = FolderBrowserDialog1.SelectedPath
-                If txtDestination.Text.EndsWith("\") Then
-                    txtDestination.Text = txtDestination.Text & m.Substring(m.LastIndexOf("\") + 1)
+                If txtDestination.Text.EndsWith(Path.DirectorySeparatorChar) Then
+                    txtDestination.Text = txtDestination.Text & m.Substring(m.LastIndexOf(Path.DirectorySeparatorChar) + 1)
                 Else
-                    txtDestination.Text = txtDestination.Text & m.Substring(m.LastIndexOf("\"))
+                    txtDestination.Text = txtDestination.Text & m.Substring(m.LastIndexOf(Path.DirectorySeparatorChar))
                 End If
             End If
         End If
@@ -97,7 +97,7 @@ Public Class FileEncrypter
             Me.EncryptFile(txtSource.Text, txtDestination.Text, bytKey, bytIV)
             a.LogFile(txtSource.Text, " Encrypted ", TimeOfDay.TimeOfDay.ToString)
             lblMessage.Text = "File Encrypted Successfully!"
-            lblFileName.Text = txtSource.Text.Substring(txtSource.Text.LastIndexOf("\") + 1)
+            lblFileName.Text = txtSource.Text.Substring(txtSource.Text.LastIndexOf(Path.DirectorySeparatorChar) + 1)
             lblFilePath.Text = txtSource.Text
             lblDate.Text = DateTime.Today
             Reset()
@@ -109,7 +109,7 @@ Public Class FileEncrypter
             Me.DecryptFile(txtSource.Text, txtDestination.Text, bytKey, bytIV)
             a.LogFile(txtSource.Text, " Decrypted ", TimeOfDay.TimeOfDay.ToString)
             lblMessage.Text = "File Decrypted Successfully!"
-            lblFileName.Text = txtSource.Text.Substring(txtSource.Text.LastIndexOf("\") + 1)
+            lblFileName.Text = txtSource.Text.Substring(txtSource.Text.LastIndexOf(Path.DirectorySeparatorChar) + 1)
             lblFilePath.Text = txtSource.Text
             lblDate.Text = File.GetLastWriteTime(txtDestination.Text)
             Reset()

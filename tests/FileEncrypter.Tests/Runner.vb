@@ -57,18 +57,19 @@ Module Runner
         Return form
     End Function
 
-    'Runs action; the modal window it opens is answered by respond (closed when none is given).
-    'Returns that window's message, or Nothing when none opened.
+    'Runs action; each modal window it opens is answered: a message box is closed and its message
+    'kept, another window (a file or folder dialog) is handed to respond. Returns the last message.
     Function Answer(ByVal action As Action, Optional ByVal respond As Action(Of Form) = Nothing) As String
         Dim seen As String = Nothing
+        Dim answered As New List(Of Form)
         Dim timer As New Timer With {.Interval = 50}
         AddHandler timer.Tick, Sub()
                                    For Each window As Form In Application.OpenForms
-                                       If Not window.Modal Then Continue For
-                                       timer.Stop()
+                                       If Not window.Modal OrElse answered.Contains(window) Then Continue For
+                                       answered.Add(window)
                                        Dim message As FieldInfo = window.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
-                                       seen = If(message Is Nothing, window.Text, message.GetValue(window))
-                                       If respond Is Nothing Then window.Close() Else respond(window)
+                                       If message IsNot Nothing Then seen = message.GetValue(window)
+                                       If message Is Nothing And respond IsNot Nothing Then respond(window) Else window.Close()
                                        Exit For
                                    Next
                                End Sub

@@ -168,9 +168,9 @@ Public Class FileEncrypter
 
     Private Function CheckRegistration()
         Try
-            Dim StartDate1 As Date = a.DateDecryption(CStr(My.Computer.Registry.LocalMachine.OpenSubKey("SOFTWARE\ZalreNix\", True).GetValue("StartDate")))
-            Dim tempInstallMonth As Integer = My.Computer.Registry.LocalMachine.OpenSubKey("SOFTWARE\ZalreNix\", True).GetValue("Installation")
-            Dim tempInstallYear As Integer = My.Computer.Registry.LocalMachine.OpenSubKey("SOFTWARE\ZalreNix\", True).GetValue("Register")
+            Dim StartDate1 As Date = a.DateDecryption(CStr(My.Computer.Registry.LocalMachine.OpenSubKey("SOFTWARE\ZalreNix", True).GetValue("StartDate")))
+            Dim tempInstallMonth As Integer = My.Computer.Registry.LocalMachine.OpenSubKey("SOFTWARE\ZalreNix", True).GetValue("Installation")
+            Dim tempInstallYear As Integer = My.Computer.Registry.LocalMachine.OpenSubKey("SOFTWARE\ZalreNix", True).GetValue("Register")
             If StartDate1 = "12/31/2025 12:00:00 AM" And tempInstallMonth = 12 And tempInstallYear = 0 Then
                 Return 100
             Else
@@ -192,10 +192,10 @@ Public Class FileEncrypter
         Dim tempInstallMonth As Integer
         Dim tempInstallYear As Integer
         Try
-            tempInstallMonth = My.Computer.Registry.LocalMachine.OpenSubKey("SOFTWARE\ZalreNix\", True).GetValue("Installation")
-            tempInstallYear = My.Computer.Registry.LocalMachine.OpenSubKey("SOFTWARE\ZalreNix\", True).GetValue("Register")
+            tempInstallMonth = My.Computer.Registry.LocalMachine.OpenSubKey("SOFTWARE\ZalreNix", True).GetValue("Installation")
+            tempInstallYear = My.Computer.Registry.LocalMachine.OpenSubKey("SOFTWARE\ZalreNix", True).GetValue("Register")
 
-            Dim StartDate1 As Date = a.DateDecryption(CStr(My.Computer.Registry.LocalMachine.OpenSubKey("SOFTWARE\ZalreNix\", True).GetValue("StartDate")))
+            Dim StartDate1 As Date = a.DateDecryption(CStr(My.Computer.Registry.LocalMachine.OpenSubKey("SOFTWARE\ZalreNix", True).GetValue("StartDate")))
 
             If (tempInstallYear = StartDate1.ToString.Substring(0, StartDate1.ToString.IndexOf("/")) And tempInstallMonth = StartDate1.ToString.Substring(StartDate1.ToString.IndexOf("/") + 1).Substring(0, StartDate1.ToString.Substring(StartDate1.ToString.IndexOf("/") + 1).ToString.IndexOf("/"))) Or StartDate1 = "12/31/2025 12:00:00 AM" Then
             Else

@@ -35,13 +35,14 @@ Module Runner
         Registry.LocalMachine.DeleteSubKeyTree("SOFTWARE\ZalreNix", False)
     End Sub
 
-    'A trial started on startDate, kept as the form keeps it; installDay differs to tamper with it.
-    Sub StartTrialOn(ByVal startDate As Date, Optional ByVal installDay As Integer = 0)
+    'A trial started on startDate, kept as the form keeps it; a different installedOn tampers with it.
+    Sub StartTrialOn(ByVal startDate As Date, Optional ByVal installedOn As Date = Nothing)
+        If installedOn = Nothing Then installedOn = startDate
         NewTrial()
         Dim key As RegistryKey = Registry.LocalMachine.CreateSubKey("SOFTWARE\ZalreNix")
         key.SetValue("StartDate", New FileEncrypterLib.SeldetecValvavex.FileEncrypter().DateEncryption(CStr(startDate)))
-        key.SetValue("Installation", If(installDay = 0, startDate.Day, installDay))
-        key.SetValue("Register", startDate.Month)
+        key.SetValue("Installation", installedOn.Day)
+        key.SetValue("Register", installedOn.Month)
         key.Close()
     End Sub
 

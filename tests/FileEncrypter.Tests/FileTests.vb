@@ -34,7 +34,7 @@ Module FileTests
         Try
             Check(Answer(AddressOf form.btnAction.PerformClick) Is Nothing, "no message")
             Check(File.Exists(encrypted) And Not File.Exists(plain), "source replaced by the .encrypted file")
-            Check(form.gbMessage.Visible, "the result panel")
+            Check(form.gbMessage.Visible And form.PictureBox1.Image IsNot Nothing, "the result panel with the file's icon")
             Check(form.lblFileName.Text = "report.txt", "the file name alone: " & form.lblFileName.Text)
             Check(form.lblProcessedbytes.Text = "10000", "bytes processed: " & form.lblProcessedbytes.Text)
             form.btnOk.PerformClick()

@@ -36,9 +36,11 @@ Public Class FileEncrypter
             End If
             Me.txtSource.Text = OpenFileDialog1.FileName
             If rdoEncrypt.Checked Then
-                Me.txtDestination.Text = txtSource.Text.Replace(".", "_") & ".encrypted"
+                Me.txtDestination.Text = Path.ChangeExtension(txtSource.Text, Nothing) & Path.GetExtension(txtSource.Text).Replace(".", "_") & ".encrypted"
             Else
-                Me.txtDestination.Text = txtSource.Text.Substring(0, txtSource.Text.LastIndexOf(".")).Replace("_", ".")
+                Dim strName As String = Path.GetFileNameWithoutExtension(txtSource.Text)
+                If strName.Contains("_") Then strName = strName.Substring(0, strName.LastIndexOf("_")) & "." & strName.Substring(strName.LastIndexOf("_") + 1)
+                Me.txtDestination.Text = Path.Combine(Path.GetDirectoryName(txtSource.Text), strName)
             End If
         End If
     End Sub
@@ -94,7 +96,10 @@ Public Class FileEncrypter
             bytKey = CreateKey(txtPassword.Text)
             bytIV = CreateIV(txtPassword.Text)
             PictureBox1.Image = a.AddIconImages(txtSource.Text)
-            Me.EncryptFile(txtSource.Text, txtDestination.Text, bytKey, bytIV)
+            If Not Me.EncryptFile(txtSource.Text, txtDestination.Text, bytKey, bytIV) Then
+                Reset()
+                Exit Sub
+            End If
             a.LogFile(txtSource.Text, " Encrypted ", TimeOfDay.TimeOfDay.ToString)
             lblMessage.Text = "File Encrypted Successfully!"
             lblFileName.Text = txtSource.Text.Substring(txtSource.Text.LastIndexOf(Path.DirectorySeparatorChar) + 1)
@@ -106,7 +111,10 @@ Public Class FileEncrypter
             bytKey = CreateKey(txtPassword.Text)
             bytIV = CreateIV(txtPassword.Text)
             PictureBox1.Image = a.AddIconImages(txtSource.Text)
-            Me.DecryptFile(txtSource.Text, txtDestination.Text, bytKey, bytIV)
+            If Not Me.DecryptFile(txtSource.Text, txtDestination.Text, bytKey, bytIV) Then
+                Reset()
+                Exit Sub
+            End If
             a.LogFile(txtSource.Text, " Decrypted ", TimeOfDay.TimeOfDay.ToString)
             lblMessage.Text = "File Decrypted Successfully!"
             lblFileName.Text = txtSource.Text.Substring(txtSource.Text.LastIndexOf(Path.DirectorySeparatorChar) + 1)
@@ -206,10 +214,10 @@ Public Class FileEncrypter
         End Try
 
     End Sub
-    Private Sub EncryptFile(ByVal strInputFile As String, _
+    Private Function EncryptFile(ByVal strInputFile As String, _
                                 ByVal strOutputFile As String, _
                                 ByVal bytKey() As Byte, _
-                                    ByVal bytIV() As Byte)
+                                    ByVal bytIV() As Byte) As Boolean
 
         Try
             fsInput = New System.IO.FileStream(strInputFile, _
@@ -259,30 +267,33 @@ Public Class FileEncrypter
             temp.Delete()
             gbMessage.Visible = True
             btnOk.Focus()
+            EncryptFile = True
         Catch ex As Exception
             If fsInput IsNot Nothing Then fsInput.Close()
-            If fsOutput IsNot Nothing Then fsOutput.Close()
-            Dim temp As FileInfo
-            temp = New FileInfo(txtDestination.Text)
-            temp.Delete()
+            If fsOutput IsNot Nothing Then
+                fsOutput.Close()
+                Dim temp As FileInfo
+                temp = New FileInfo(txtDestination.Text)
+                temp.Delete()
+            End If
             MessageBox.Show("Access Denied!Protected File")
         End Try
         fsInput = Nothing
         fsOutput = Nothing
 
-    End Sub
+    End Function
 
-    Private Sub DecryptFile(ByVal strInputFile As String, _
+    Private Function DecryptFile(ByVal strInputFile As String, _
         ByVal strOutputFile As String, _
         ByVal bytKey() As Byte, _
-        ByVal bytIV() As Byte)
+        ByVal bytIV() As Byte) As Boolean
 
-        fsInput = New System.IO.FileStream(strInputFile, _
-         System.IO.FileMode.Open, System.IO.FileAccess.Read)
-
-        fsOutput = New System.IO.FileStream(strOutputFile, _
-         System.IO.FileMode.OpenOrCreate, System.IO.FileAccess.Write)
         Try
+            fsInput = New System.IO.FileStream(strInputFile, _
+             System.IO.FileMode.Open, System.IO.FileAccess.Read)
+
+            fsOutput = New System.IO.FileStream(strOutputFile, _
+             System.IO.FileMode.OpenOrCreate, System.IO.FileAccess.Write)
 
             fsOutput.SetLength(0)
 
@@ -317,19 +328,26 @@ Public Class FileEncrypter
             temp.Delete()
             gbMessage.Visible = True
             btnOk.Focus()
+            DecryptFile = True
         Catch ex As Exception
-            fsInput.Close()
-            fsOutput.Close()
-            Dim temp As FileInfo
-            temp = New FileInfo(txtDestination.Text)
-            temp.Delete()
+            If fsInput IsNot Nothing Then fsInput.Close()
+            If fsOutput IsNot Nothing Then
+                fsOutput.Close()
+                Dim temp As FileInfo
+                temp = New FileInfo(txtDestination.Text)
+                temp.Delete()
+            End If
             txtPassword.Clear()
             txtRPassword.Clear()
-            MessageBox.Show("You Entered Wrong Password", "Password")
+            If TypeOf ex Is CryptographicException Then
+                MessageBox.Show("You Entered Wrong Password", "Password")
+            Else
+                MessageBox.Show("Access Denied!Protected File")
+            End If
         End Try
         fsInput = Nothing
         fsOutput = Nothing
-    End Sub
+    End Function
 
     Private Sub Form1_HelpButtonClicked(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.HelpButtonClicked
         If Me.Text = "File Encrypter" Then

@@ -72,6 +72,14 @@ Module FileTests
         Finally
             form.Dispose()
         End Try
+
+        form = ReadyForm(True, encrypted, Path.Combine(folder, "gone", "notes.txt"), "right")
+        Try
+            Check(Answer(AddressOf form.btnAction.PerformClick) = "Access Denied!Protected File", "a destination that can't be written is told")
+            Check(File.Exists(encrypted) And form.btnAction.Enabled, "the encrypted file kept, the screen usable")
+        Finally
+            form.Dispose()
+        End Try
     End Sub
 
     Public Sub ActionRefusesMissingOrMismatchedInput()
@@ -115,9 +123,10 @@ Module FileTests
     End Sub
 
     Public Sub BrowseRefusesTheWrongKindOfFile()
-        Dim folder As String = NewFolder()
-        Dim plain As String = Path.Combine(folder, "plan.txt")
-        Dim encrypted As String = Path.Combine(folder, "plan_txt.encrypted")
+        Dim folder As String = Path.Combine(NewFolder(), "old_plans.2024")
+        Directory.CreateDirectory(folder)
+        Dim plain As String = Path.Combine(folder, "plan_b.txt")
+        Dim encrypted As String = Path.Combine(folder, "plan_b_txt.encrypted")
         File.WriteAllText(plain, "plan")
         File.WriteAllText(encrypted, "cipher")
         NewTrial()
@@ -126,6 +135,8 @@ Module FileTests
             form.btnContinue.PerformClick()
             Check(Browse(form, encrypted) = "Selected File already Encrypted", "a .encrypted file refused for Encrypt")
             Check(form.txtSource.Text = "Click Browse to Load File...", "no source taken")
+            Check(Browse(form, plain) Is Nothing, "a plain file taken for Encrypt")
+            Check(form.txtDestination.Text = encrypted, "the .encrypted file beside it: " & form.txtDestination.Text)
             form.rdoDecrypt.Checked = True
             Check(Browse(form, plain) = "Selected File is Not Encrypted", "a plain file refused for Decrypt")
             Check(Browse(form, encrypted) Is Nothing, "a .encrypted file taken for Decrypt")

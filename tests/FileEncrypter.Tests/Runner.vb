@@ -75,8 +75,11 @@ Module Runner
                                    Next
                                End Sub
         timer.Start()
-        action()
-        timer.Dispose()
+        Try
+            action()
+        Finally
+            timer.Dispose()
+        End Try
         Return seen
     End Function
 

@@ -13,7 +13,7 @@ Public Class FileEncrypter
     Private EncOrDecFlag As Boolean
     Private _fName As String
     Private _selectedFile As String
-    Private a As New FileEncrypterLib.SeldetecValvavex.FileEncrypter
+    Private encrypterLib As New FileEncrypterLib.SeldetecValvavex.FileEncrypter
 
     Private Sub btnBrowse_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnBrowse.Click
         If rdoEncrypt.Checked Then
@@ -95,12 +95,12 @@ Public Class FileEncrypter
         If EncOrDecFlag = True Then
             bytKey = CreateKey(txtPassword.Text)
             bytIV = CreateIV(txtPassword.Text)
-            PictureBox1.Image = a.AddIconImages(txtSource.Text)
+            PictureBox1.Image = encrypterLib.AddIconImages(txtSource.Text)
             If Not Me.EncryptFile(txtSource.Text, txtDestination.Text, bytKey, bytIV) Then
                 Reset()
                 Exit Sub
             End If
-            a.LogFile(txtSource.Text, " Encrypted ", TimeOfDay.TimeOfDay.ToString)
+            encrypterLib.LogFile(txtSource.Text, " Encrypted ", TimeOfDay.TimeOfDay.ToString)
             lblMessage.Text = "File Encrypted Successfully!"
             lblFileName.Text = txtSource.Text.Substring(txtSource.Text.LastIndexOf(Path.DirectorySeparatorChar) + 1)
             lblFilePath.Text = txtSource.Text
@@ -110,12 +110,12 @@ Public Class FileEncrypter
         Else
             bytKey = CreateKey(txtPassword.Text)
             bytIV = CreateIV(txtPassword.Text)
-            PictureBox1.Image = a.AddIconImages(txtSource.Text)
+            PictureBox1.Image = encrypterLib.AddIconImages(txtSource.Text)
             If Not Me.DecryptFile(txtSource.Text, txtDestination.Text, bytKey, bytIV) Then
                 Reset()
                 Exit Sub
             End If
-            a.LogFile(txtSource.Text, " Decrypted ", TimeOfDay.TimeOfDay.ToString)
+            encrypterLib.LogFile(txtSource.Text, " Decrypted ", TimeOfDay.TimeOfDay.ToString)
             lblMessage.Text = "File Decrypted Successfully!"
             lblFileName.Text = txtSource.Text.Substring(txtSource.Text.LastIndexOf(Path.DirectorySeparatorChar) + 1)
             lblFilePath.Text = txtSource.Text
@@ -176,7 +176,7 @@ Public Class FileEncrypter
 
     Private Function CheckRegistration()
         Try
-            Dim StartDate1 As Date = a.DateDecryption(CStr(My.Computer.Registry.LocalMachine.OpenSubKey("SOFTWARE\ZalreNix", True).GetValue("StartDate")))
+            Dim StartDate1 As Date = encrypterLib.DateDecryption(CStr(My.Computer.Registry.LocalMachine.OpenSubKey("SOFTWARE\ZalreNix", True).GetValue("StartDate")))
             Dim tempInstallMonth As Integer = My.Computer.Registry.LocalMachine.OpenSubKey("SOFTWARE\ZalreNix", True).GetValue("Installation")
             Dim tempInstallYear As Integer = My.Computer.Registry.LocalMachine.OpenSubKey("SOFTWARE\ZalreNix", True).GetValue("Register")
             If StartDate1 = "12/31/2025 12:00:00 AM" And tempInstallMonth = 12 And tempInstallYear = 0 Then
@@ -188,7 +188,7 @@ Public Class FileEncrypter
             End If
         Catch ex As Exception
             My.Computer.Registry.LocalMachine.CreateSubKey("SOFTWARE\ZalreNix")
-            My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SOFTWARE\ZalreNix", "StartDate", a.DateEncryption(CStr(Date.Now)))
+            My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SOFTWARE\ZalreNix", "StartDate", encrypterLib.DateEncryption(CStr(Date.Now)))
             My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SOFTWARE\ZalreNix", "ApplicationPath", My.Application.Info.DirectoryPath)
             My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SOFTWARE\ZalreNix", "Version", My.Application.Info.Version)
             My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SOFTWARE\ZalreNix", "Installation", DateTime.Now.Day)
@@ -203,14 +203,14 @@ Public Class FileEncrypter
             tempInstallMonth = My.Computer.Registry.LocalMachine.OpenSubKey("SOFTWARE\ZalreNix", True).GetValue("Installation")
             tempInstallYear = My.Computer.Registry.LocalMachine.OpenSubKey("SOFTWARE\ZalreNix", True).GetValue("Register")
 
-            Dim StartDate1 As Date = a.DateDecryption(CStr(My.Computer.Registry.LocalMachine.OpenSubKey("SOFTWARE\ZalreNix", True).GetValue("StartDate")))
+            Dim StartDate1 As Date = encrypterLib.DateDecryption(CStr(My.Computer.Registry.LocalMachine.OpenSubKey("SOFTWARE\ZalreNix", True).GetValue("StartDate")))
 
             If (tempInstallYear = StartDate1.ToString.Substring(0, StartDate1.ToString.IndexOf("/")) And tempInstallMonth = StartDate1.ToString.Substring(StartDate1.ToString.IndexOf("/") + 1).Substring(0, StartDate1.ToString.Substring(StartDate1.ToString.IndexOf("/") + 1).ToString.IndexOf("/"))) Or StartDate1 = "12/31/2025 12:00:00 AM" Then
             Else
-                My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SOFTWARE\ZalreNix", "StartDate", a.DateEncryption(CStr(tempInstallYear & "/" & tempInstallMonth & "/" & DateTime.Now.Year & " 12:00:00 AM")))
+                My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SOFTWARE\ZalreNix", "StartDate", encrypterLib.DateEncryption(CStr(tempInstallYear & "/" & tempInstallMonth & "/" & DateTime.Now.Year & " 12:00:00 AM")))
             End If
         Catch ex As Exception
-            My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SOFTWARE\ZalreNix", "StartDate", a.DateEncryption(CStr(tempInstallYear & "/" & tempInstallMonth & "/" & DateTime.Now.Year & " 12:00:00 AM")))
+            My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SOFTWARE\ZalreNix", "StartDate", encrypterLib.DateEncryption(CStr(tempInstallYear & "/" & tempInstallMonth & "/" & DateTime.Now.Year & " 12:00:00 AM")))
         End Try
 
     End Sub
@@ -440,7 +440,7 @@ Public Class FileEncrypter
     End Sub
 
     Private Sub txtRegistration_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtRegistration.TextChanged
-        If txtRegistration.Text = a.Registration(lblComputer) Then
+        If txtRegistration.Text = encrypterLib.Registration(lblComputer) Then
             picReg.Image = ImageList1.Images(2)
             btnContinue.Enabled = True
         Else
@@ -454,8 +454,8 @@ Public Class FileEncrypter
             gbHelp.Visible = False
             gbRegister.Visible = False
         Else
-            If txtRegistration.Text = a.Registration(lblComputer) Then
-                a.RegisterApplication()
+            If txtRegistration.Text = encrypterLib.Registration(lblComputer) Then
+                encrypterLib.RegisterApplication()
                 gbRegister.Visible = False
                 Me.Text = "File Encrypter"
                 MessageBox.Show("Congratulation! Registered Successfully", "Registration")

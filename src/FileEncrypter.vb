@@ -241,11 +241,11 @@ Public Class FileEncrypter
             Dim csMyEncryptor As CryptoStream
 
             'Use the Rijndael.
-            Dim rjnFrontPorch As New RijndaelManaged
+            Dim rjnAlgorithm As New RijndaelManaged
 
             'Create the object for encrypting. 
             csMyEncryptor = New CryptoStream(fsOutput, _
-                rjnFrontPorch.CreateEncryptor(bytKey, bytIV), CryptoStreamMode.Write)
+                rjnAlgorithm.CreateEncryptor(bytKey, bytIV), CryptoStreamMode.Write)
 
             'Loop through the infile, reading each block, 
             'encrypting, and writing to the outfile. 
@@ -303,11 +303,11 @@ Public Class FileEncrypter
             Dim intBytesInCurrentBlock As Integer
 
             Dim csMyDecryptor As CryptoStream
-            Dim rjnFrontPorch As New RijndaelManaged
+            Dim rjnAlgorithm As New RijndaelManaged
 
             'Create the object for decryption. 
             csMyDecryptor = New CryptoStream(fsOutput, _
-                rjnFrontPorch.CreateDecryptor(bytKey, bytIV), CryptoStreamMode.Write)
+                rjnAlgorithm.CreateDecryptor(bytKey, bytIV), CryptoStreamMode.Write)
 
             While lngBytesProcessed < lngFileLength
                 intBytesInCurrentBlock = fsInput.Read(bytBuffer, 0, 4096)

@@ -507,15 +507,15 @@ Public Class FileEncrypter
     End Sub
 
 
-    Private Sub lblEmail_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lblEmail.Click
+    Private Sub lblEmail_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lblEmail.Click
         System.Diagnostics.Process.Start("mailto:support@fileencrypter.example" & "?subject=FileEncrypter Activation" & " &body=File Encrypter Version 1.0 " & "File Encrypter Version 1.0 Copyright © 2011 By Alex Jordan Morgan " & "Computer Name : '" & My.Computer.Name & "' Installation Number : " & "'" & lblInstallmentNo.Text & "'")
     End Sub
 
-    Private Sub Label29_MouseHover1(ByVal sender As Object, ByVal e As System.EventArgs) Handles lblEmail.MouseHover
+    Private Sub lblEmail_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles lblEmail.MouseHover
         lblEmail.ForeColor = Color.Red
     End Sub
 
-    Private Sub Label29_MouseLeave1(ByVal sender As Object, ByVal e As System.EventArgs) Handles lblEmail.MouseLeave
+    Private Sub lblEmail_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles lblEmail.MouseLeave
         lblEmail.ForeColor = Color.DodgerBlue
     End Sub
 End Class

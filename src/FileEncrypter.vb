@@ -126,8 +126,7 @@ Public Class FileEncrypter
 
     Private Function CreateKey(ByVal strPassword As String) As Byte()
         Dim chrData() As Char = strPassword.ToCharArray
-        Dim intLength As Integer = chrData.GetUpperBound(0)
-        Dim bytDataToHash(intLength) As Byte
+        Dim bytDataToHash(chrData.GetUpperBound(0)) As Byte
 
         For i As Integer = 0 To chrData.GetUpperBound(0)
             bytDataToHash(i) = Asc(chrData(i))
@@ -146,8 +145,7 @@ Public Class FileEncrypter
 
     Private Function CreateIV(ByVal strPassword As String) As Byte()
         Dim chrIV() As Char = strPassword.ToCharArray
-        Dim intLength As Integer = chrIV.GetUpperBound(0)
-        Dim bytDataToHash(intLength) As Byte
+        Dim bytDataToHash(chrIV.GetUpperBound(0)) As Byte
 
         For i As Integer = 0 To chrIV.GetUpperBound(0)
             bytDataToHash(i) = Asc(chrIV(i))
@@ -262,9 +260,7 @@ Public Class FileEncrypter
             csMyEncryptor.Close()
             fsInput.Close()
             fsOutput.Close()
-            Dim temp As FileInfo
-            temp = New FileInfo(txtSource.Text)
-            temp.Delete()
+            File.Delete(txtSource.Text)
             gbMessage.Visible = True
             btnOk.Focus()
             EncryptFile = True
@@ -272,9 +268,7 @@ Public Class FileEncrypter
             If fsInput IsNot Nothing Then fsInput.Close()
             If fsOutput IsNot Nothing Then
                 fsOutput.Close()
-                Dim temp As FileInfo
-                temp = New FileInfo(txtDestination.Text)
-                temp.Delete()
+                File.Delete(txtDestination.Text)
             End If
             MessageBox.Show("Access Denied!Protected File")
         End Try
@@ -323,9 +317,7 @@ Public Class FileEncrypter
             fsInput.Close()
             fsOutput.Close()
 
-            Dim temp As FileInfo
-            temp = New FileInfo(txtSource.Text)
-            temp.Delete()
+            File.Delete(txtSource.Text)
             gbMessage.Visible = True
             btnOk.Focus()
             DecryptFile = True
@@ -333,9 +325,7 @@ Public Class FileEncrypter
             If fsInput IsNot Nothing Then fsInput.Close()
             If fsOutput IsNot Nothing Then
                 fsOutput.Close()
-                Dim temp As FileInfo
-                temp = New FileInfo(txtDestination.Text)
-                temp.Delete()
+                File.Delete(txtDestination.Text)
             End If
             txtPassword.Clear()
             txtRPassword.Clear()

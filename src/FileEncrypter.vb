@@ -50,12 +50,12 @@ Public Class FileEncrypter
             MessageBox.Show("Please first select Source file", "Change")
         Else
             If FolderBrowserDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
-                Dim m As String = txtDestination.Text
+                Dim strOldDestination As String = txtDestination.Text
                 txtDestination.Text = FolderBrowserDialog1.SelectedPath
                 If txtDestination.Text.EndsWith(Path.DirectorySeparatorChar) Then
-                    txtDestination.Text = txtDestination.Text & m.Substring(m.LastIndexOf(Path.DirectorySeparatorChar) + 1)
+                    txtDestination.Text = txtDestination.Text & strOldDestination.Substring(strOldDestination.LastIndexOf(Path.DirectorySeparatorChar) + 1)
                 Else
-                    txtDestination.Text = txtDestination.Text & m.Substring(m.LastIndexOf(Path.DirectorySeparatorChar))
+                    txtDestination.Text = txtDestination.Text & strOldDestination.Substring(strOldDestination.LastIndexOf(Path.DirectorySeparatorChar))
                 End If
             End If
         End If
